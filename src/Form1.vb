@@ -207,6 +207,7 @@ Partial Friend Class Form1
 	''' </summary>
 	Dim c_data As Byte
 	Dim setting As String
+	Dim Form1_tmp_data As String
 	''' <summary>
 	''' Being a Byte, Rcont cannot count past 255. With the default integer overflow checks, adding
 	''' 1 to 255 throws OverflowException rather than wrapping to 0.
