@@ -568,7 +568,7 @@ ErrorHandler:
 
         ' A click toggles the cell between the button-face system color (clear) and the
         ' window-text system color (set).
-        If System.Drawing.ColorTranslator.ToOle(map1(Index).BackColor) = &H8000000F Then
+        If map1(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F) Then
             map1(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
         Else
             map1(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
@@ -578,7 +578,7 @@ ErrorHandler:
     Private Sub map2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles map2.Click
         Dim Index As Short = map2.GetIndex(eventSender)
 
-        If System.Drawing.ColorTranslator.ToOle(map2(Index).BackColor) = &H8000000F Then
+        If map2(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F) Then
             map2(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
         Else
             map2(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
@@ -588,7 +588,7 @@ ErrorHandler:
     Private Sub map3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles map3.Click
         Dim Index As Short = map3.GetIndex(eventSender)
 
-        If System.Drawing.ColorTranslator.ToOle(map3(Index).BackColor) = &H8000000F Then
+        If map3(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F) Then
             map3(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
         Else
             map3(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
@@ -598,7 +598,7 @@ ErrorHandler:
     Private Sub map4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles map4.Click
         Dim Index As Short = map4.GetIndex(eventSender)
 
-        If System.Drawing.ColorTranslator.ToOle(map4(Index).BackColor) = &H8000000F Then
+        If map4(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F) Then
             map4(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
         Else
             map4(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
@@ -608,7 +608,7 @@ ErrorHandler:
     Private Sub map5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles map5.Click
         Dim Index As Short = map5.GetIndex(eventSender)
 
-        If System.Drawing.ColorTranslator.ToOle(map5(Index).BackColor) = &H8000000F Then
+        If map5(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F) Then
             map5(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
         Else
             map5(Index).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)

@@ -249,23 +249,23 @@ Partial Friend Class Form1
         For I = 0 To 6
             ' A button counts as lit only with the exact system color map_reset assigns; any other
             ' color reads as unlit.
-            If (System.Drawing.ColorTranslator.ToOle(map1(I).BackColor) = &H80000008) Then rec_data(udc_addr + 1) = rec_data(udc_addr + 1) + (CDec(2) ^ I)
+            If (map1(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 1) = rec_data(udc_addr + 1) + (CDec(2) ^ I)
         Next I
 		rec_data(udc_addr + 2) = 0
         For I = 0 To 6
-            If (System.Drawing.ColorTranslator.ToOle(map2(I).BackColor) = &H80000008) Then rec_data(udc_addr + 2) = rec_data(udc_addr + 2) + (CDec(2) ^ I)
+            If (map2(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 2) = rec_data(udc_addr + 2) + (CDec(2) ^ I)
         Next I
 		rec_data(udc_addr + 3) = 0
         For I = 0 To 6
-            If (System.Drawing.ColorTranslator.ToOle(map3(I).BackColor) = &H80000008) Then rec_data(udc_addr + 3) = rec_data(udc_addr + 3) + (CDec(2) ^ I)
+            If (map3(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 3) = rec_data(udc_addr + 3) + (CDec(2) ^ I)
         Next I
 		rec_data(udc_addr + 4) = 0
         For I = 0 To 6
-            If (System.Drawing.ColorTranslator.ToOle(map4(I).BackColor) = &H80000008) Then rec_data(udc_addr + 4) = rec_data(udc_addr + 4) + (CDec(2) ^ I)
+            If (map4(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 4) = rec_data(udc_addr + 4) + (CDec(2) ^ I)
         Next I
 		rec_data(udc_addr + 5) = 0
         For I = 0 To 6
-            If (System.Drawing.ColorTranslator.ToOle(map5(I).BackColor) = &H80000008) Then rec_data(udc_addr + 5) = rec_data(udc_addr + 5) + (CDec(2) ^ I)
+            If (map5(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 5) = rec_data(udc_addr + 5) + (CDec(2) ^ I)
         Next I
 	End Sub
 
