@@ -162,6 +162,7 @@ Partial Friend Class Form1
         Char_Renamed.SelectedIndex = 0
         Command_Renamed.SelectedIndex = 1
 		Passthru.SelectedIndex = 0
+		standby.SelectedIndex = 0
 		Op_L1A.Checked = True
 		Op_L2A.Checked = True
 
@@ -174,7 +175,7 @@ Partial Friend Class Form1
             L2A(I).Text = Mid(str2, I, 1)
         Next I
 
-        For I = 69 To 72
+        For I = 69 To 74
             rec_data(I) = 0
         Next I
         ' Back to slot 1, whose bytes start at 69.
