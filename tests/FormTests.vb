@@ -51,59 +51,36 @@ Public Class FormTests
                 End Sub)
     End Sub
 
-    <Fact>
-    Public Sub Line1_SwitchesEachBoxBetweenAsciiAndHex_AndClearEmptiesTheShownBoxes()
+    ' Line 1 has 20 boxes, line 2 has 40, each with its own ASCII and Hex options and Clear button.
+    <Theory, InlineData(1), InlineData(2)>
+    Public Sub EachLine_SwitchesEachBoxBetweenAsciiAndHex_AndClearEmptiesTheShownBoxes(ByVal number As Integer)
         App.Run(Sub(form, app)
+                    Dim hexBoxes = If(number = 1, form.L1H, form.L2H), asciiBoxes = If(number = 1, form.L1A, form.L2A)
+                    Dim hexOption = If(number = 1, form.Op_L1H, form.Op_L2H), asciiOption = If(number = 1, form.Op_L1A, form.Op_L2A)
+                    Dim clear = If(number = 1, form.CLR_MSG1, form.CLR_MSG2)
+                    Dim last = CShort(20 * number)
                     form.SSTab1.SelectedIndex = 1
-                    form.L1H(1).Text = "41"
-                    form.L1H(2).Text = "07"
-                    form.L1H(20).Text = "7e"
-                    form.Op_L1A.PerformClick()
-                    Assert.Equal("A" & Chr(7), form.L1A(1).Text & form.L1A(2).Text)
-                    Assert.Equal("~", form.L1A(20).Text)
-                    Assert.Equal("", Line(form.L1H, 20))
-                    Assert.True(form.L1A(1).Visible And Not form.L1H(1).Visible)
+                    hexBoxes(1).Text = "41"
+                    hexBoxes(2).Text = "07"
+                    hexBoxes(last).Text = "7e"
+                    asciiOption.PerformClick()
+                    Assert.Equal("A" & Chr(7), asciiBoxes(1).Text & asciiBoxes(2).Text)
+                    Assert.Equal("~", asciiBoxes(last).Text)
+                    Assert.Equal("", Line(hexBoxes, last))
+                    Assert.True(asciiBoxes(last).Visible And Not hexBoxes(last).Visible)
 
-                    form.L1A(3).Text = "z"
-                    form.Op_L1H.PerformClick()
-                    Assert.Equal("41077A", form.L1H(1).Text & form.L1H(2).Text & form.L1H(3).Text)
-                    Assert.Equal("7E", form.L1H(20).Text)
-                    Assert.Equal("", Line(form.L1A, 20))
+                    asciiBoxes(3).Text = "z"
+                    hexOption.PerformClick()
+                    Assert.Equal("41077A", hexBoxes(1).Text & hexBoxes(2).Text & hexBoxes(3).Text)
+                    Assert.Equal("7E", hexBoxes(last).Text)
+                    Assert.Equal("", Line(asciiBoxes, last))
 
-                    form.CLR_MSG1.PerformClick()
-                    Assert.Equal("", Line(form.L1H, 20))
-                    form.Op_L1A.PerformClick()
-                    Type(form.L1A, "AB")
-                    form.CLR_MSG1.PerformClick()
-                    Assert.Equal("", Line(form.L1A, 20))
-                End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub Line2_SwitchesEachBoxBetweenAsciiAndHex_AndClearEmptiesTheShownBoxes()
-        App.Run(Sub(form, app)
-                    form.SSTab1.SelectedIndex = 1
-                    form.L2H(1).Text = "41"
-                    form.L2H(2).Text = "07"
-                    form.L2H(40).Text = "7e"
-                    form.Op_L2A.PerformClick()
-                    Assert.Equal("A" & Chr(7), form.L2A(1).Text & form.L2A(2).Text)
-                    Assert.Equal("~", form.L2A(40).Text)
-                    Assert.Equal("", Line(form.L2H, 40))
-                    Assert.True(form.L2A(40).Visible And Not form.L2H(40).Visible)
-
-                    form.L2A(3).Text = "z"
-                    form.Op_L2H.PerformClick()
-                    Assert.Equal("41077A", form.L2H(1).Text & form.L2H(2).Text & form.L2H(3).Text)
-                    Assert.Equal("7E", form.L2H(40).Text)
-                    Assert.Equal("", Line(form.L2A, 40))
-
-                    form.CLR_MSG2.PerformClick()
-                    Assert.Equal("", Line(form.L2H, 40))
-                    form.Op_L2A.PerformClick()
-                    Type(form.L2A, "AB")
-                    form.CLR_MSG2.PerformClick()
-                    Assert.Equal("", Line(form.L2A, 40))
+                    clear.PerformClick()
+                    Assert.Equal("", Line(hexBoxes, last))
+                    asciiOption.PerformClick()
+                    Type(asciiBoxes, "AB")
+                    clear.PerformClick()
+                    Assert.Equal("", Line(asciiBoxes, last))
                 End Sub)
     End Sub
 End Class
