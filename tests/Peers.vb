@@ -56,11 +56,12 @@ Friend Module Peers
     End Sub
 
     ' A test's own peer on Com3, run on a thread of its own while the program talks to it.
-    Sub Peer(ByVal talk As Action(Of Global.Display.Pty))
+    Function Peer(ByVal talk As Action(Of Global.Display.Pty)) As Thread
         Dim port As New Global.Display.Pty("Com3")
         Dim thread As New Thread(Sub() talk(port)) With {.IsBackground = True}
         thread.Start()
-    End Sub
+        Return thread
+    End Function
 
     ' Picks Com3 in the Com Port list.
     Sub ChooseCom3(ByVal form As VFD.Form1)

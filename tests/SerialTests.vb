@@ -88,16 +88,17 @@ Public Class SerialTests
     <Fact>
     Public Sub AWrongHandshakeAnswer_Sends55AndNoSettings()
         Dim got As Byte() = Nothing
-        Peer(Sub(port)
-                 Dim frame = port.Receive(10)
-                 port.Send({CByte((Global.Display.Display.Handshake(frame.Skip(2).ToArray()) + 1) Mod 256)})
-                 got = port.Receive(1)
-             End Sub)
+        Dim peerThread = Peer(Sub(port)
+                                  Dim frame = port.Receive(10)
+                                  port.Send({CByte((Global.Display.Display.Handshake(frame.Skip(2).ToArray()) + 1) Mod 256)})
+                                  got = port.Receive(1)
+                              End Sub)
         App.Run(Sub(form, app)
                     ChooseCom3(form)
                     form.Download.PerformClick()
                     Assert.Equal({"IRC check error ! Please retry again !"}, app.Shown)
                 End Sub)
+        Assert.True(peerThread.Join(5000))
         Assert.Equal(New Byte() {&H55}, got)
     End Sub
 
