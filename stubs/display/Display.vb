@@ -16,7 +16,8 @@ Public Module Display
         Do
             Dim command = port.Receive(1)
             If command(0) = &H1B Then command = command.Concat(port.Receive(1)).ToArray()
-            If Pty.Show(command) = "1B EF" Then
+            Dim frame = Pty.Show(command)
+            If frame = "1B EF" Then
                 Dim digits = port.Receive(8)
                 Dim answer = Handshake(digits)
                 Console.WriteLine("Got 1B EF " & Pty.Show(digits) & " (download, date " & String.Concat(digits) & "); answer " & Pty.Show({answer}))
@@ -28,11 +29,11 @@ Public Module Display
                 Else
                     Console.WriteLine("Got " & Pty.Show(reply) & " (download refused); kept what it had")
                 End If
-            ElseIf Pty.Show(command) = "1B EE" Then
+            ElseIf frame = "1B EE" Then
                 Console.WriteLine("Got 1B EE (get setting); answer AA and the 126 setting bytes kept")
                 port.Send(New Byte() {&HAA}.Concat(kept).ToArray())
             Else
-                Console.WriteLine("Got " & Pty.Show(command) & " (not a command); ignored")
+                Console.WriteLine("Got " & frame & " (not a command); ignored")
             End If
         Loop
     End Sub
