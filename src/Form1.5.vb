@@ -477,10 +477,10 @@ Partial Friend Class Form1
     Private Sub Load_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Load_Renamed.Click
         OpenFileOpen.Filter = "VFD Files(*.vfd) | *.vfd"
         OpenFileSave.Filter = "VFD Files(*.vfd) | *.vfd"
-        OpenFileOpen.ShowDialog()
+        If OpenFileOpen.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         OpenFileSave.FileName = OpenFileOpen.FileName
         read_data = OpenFileOpen.FileName
-        ' An empty name means the open dialog was cancelled.
+        ' An empty name loads nothing.
         If read_data = "" Then
             Exit Sub
         End If

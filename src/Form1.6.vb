@@ -81,11 +81,11 @@ Partial Friend Class Form1
 	Private Sub Save_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Save.Click
         OpenFileOpen.Filter = "VFD Files(*.bin) | *.vfd"
         OpenFileSave.Filter = "VFD Files(*.bin) | *.vfd"
-        OpenFileSave.ShowDialog()
+        If OpenFileSave.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         OpenFileOpen.FileName = OpenFileSave.FileName
         read_data = OpenFileOpen.FileName
 
-        If OpenFileOpen.FileName = "VFD.vfd" Then
+        If System.IO.Path.GetFileName(OpenFileOpen.FileName) = "VFD.vfd" Then
             MsgBox("VFD.vfd can't be saved")
             Exit Sub
         End If

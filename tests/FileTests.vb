@@ -26,8 +26,26 @@ Public Class FileTests
                     Assert.Equal(Text.Encoding.ASCII.GetBytes("HELLO").Concat(New Byte(14) {}), Bytes(saved, 7, 26))
                     Assert.Equal(New Byte() {&H31, &H32}.Concat(New Byte(37) {}), Bytes(saved, 27, 66))
 
+                    ' A cancelled save dialog writes nothing, not even to the file saved before.
+                    form.Command_Renamed.SelectedIndex = 3
+                    app.Answers.Enqueue(AddressOf App.Cancel)
+                    form.Save.PerformClick()
+                    Assert.Equal(saved, IO.File.ReadAllBytes(path))
+                    ' The default file VFD.vfd is never written, whichever folder the dialog is in.
+                    Dim protectedFile = IO.Path.Combine(IO.Path.GetDirectoryName(path), "VFD.vfd")
+                    IO.File.Delete(protectedFile)
+                    app.Answers.Enqueue(App.FileName(protectedFile))
+                    form.Save.PerformClick()
+                    Assert.Equal({"VFD.vfd can't be saved"}, app.Shown)
+                    Assert.False(IO.File.Exists(protectedFile))
+                    app.Shown.Clear()
+
                     form.SetAllDefault.PerformClick()
                     LoadFile(form, app, path, AddressOf App.Cancel)
+                    Assert.Equal({"Are you sure to Load ?"}, app.Shown)
+                    ' A cancelled open dialog asks nothing and loads nothing.
+                    app.Answers.Enqueue(AddressOf App.Cancel)
+                    form.Load_Renamed.PerformClick()
                     Assert.Equal({"Are you sure to Load ?"}, app.Shown)
                     Assert.Equal(1, form.Command_Renamed.SelectedIndex)
                     Assert.True(form.Op_L1A.Checked)
