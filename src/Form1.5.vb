@@ -510,6 +510,7 @@ ErrorHandler:
         tmp_Psc(0) = 1
         FileClose(tmp_Psc)
 
+        standby.SelectedIndex = rec_data(1)
         BaudRate.SelectedIndex = rec_data(2)
         Char_Renamed.SelectedIndex = rec_data(4)
         Command_Renamed.SelectedIndex = rec_data(6)

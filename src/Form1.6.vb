@@ -91,6 +91,7 @@ Partial Friend Class Form1
         End If
 
         If read_data = "" Then Exit Sub
+        rec_data(1) = standby.SelectedIndex
         rec_data(2) = BaudRate.SelectedIndex
         rec_data(4) = Char_Renamed.SelectedIndex
         rec_data(6) = Command_Renamed.SelectedIndex
