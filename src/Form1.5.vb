@@ -489,10 +489,10 @@ Partial Friend Class Form1
         I = MsgBox("Are you sure to Load ?", 1, "Load File")
         udc_addr = &H45
         udc_cont = 1
+        On Error GoTo ErrorHandler
         If I = 1 Then
             Refresh_AP()
         End If
-        On Error GoTo ErrorHandler
         Exit Sub
 ErrorHandler:
         MsgBox("Error")
