@@ -390,7 +390,7 @@ Partial Friend Class Form1
         Loop
         '********************************************************************************************************
 
-        SerialPort1.Read(tmp_data, 0, 127)
+        length = SerialPort1.Read(tmp_data, 0, 127)
 
         For I = 0 To 126 Step 1
             rec_data(I) = tmp_data(I)
@@ -398,24 +398,24 @@ Partial Friend Class Form1
 
         SerialPort1.Close()
 
-        ' The block is accepted only when element 0 is AA.
-        If (rec_data(0) <> &HAA) Or (UBound(rec_data) < 125) Then
+        ' The block is accepted only when all 127 bytes came and element 0 is AA.
+        If (rec_data(0) <> &HAA) Or (length < 127) Then
             MsgBox("Receive Check bit Error !!")
             Exit Sub
         End If
         '********************************************************************************************************
         T = LBound(rec_data)
         MsgBox("Upload O.K!")
-        If rec_data(T + 2) < 4 Then
+        If rec_data(T + 2) < 2 Then
             BaudRate.SelectedIndex = rec_data(T + 2)
         End If
-        If rec_data(T + 4) < 17 Then
+        If rec_data(T + 4) < 16 Then
             Char_Renamed.SelectedIndex = rec_data(T + 4)
         End If
-        If rec_data(T + 6) < 17 Then
+        If rec_data(T + 6) < 10 Then
             Command_Renamed.SelectedIndex = rec_data(T + 6)
         End If
-        If rec_data(T + 68) < 4 Then
+        If rec_data(T + 68) < 3 Then
             Passthru.SelectedIndex = rec_data(T + 68)
         End If
         If rec_data(T + 1) < 11 Then
