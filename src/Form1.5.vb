@@ -108,8 +108,8 @@ Partial Friend Class Form1
             out_addr = out_addr + 1
         Next I
 
-        ' Index 0 of the port list counts as no port chosen.
-        If Comm.SelectedIndex = 0 Then
+        ' Index 0 of the port list, or no entry at all, counts as no port chosen.
+        If Comm.SelectedIndex <= 0 Then
             MsgBox("Please select COM Port!!")
             Exit Sub
         Else
@@ -346,7 +346,7 @@ Partial Friend Class Form1
         Dim tmp_data() As Byte = New Byte(1024) {}
         Array.Clear(rec_data, 0, rec_data.Length)
 
-        If Comm.SelectedIndex = 0 Then
+        If Comm.SelectedIndex <= 0 Then
             MsgBox("Please select COM Port!!")
             Exit Sub
         Else

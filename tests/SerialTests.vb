@@ -65,6 +65,10 @@ Public Class SerialTests
     Public Sub PortList_AClickScansAgainAndListsCom3WhileTheDisplayRuns()
         App.Run(Sub(form, app)
                     Assert.Equal({""}, form.Comm.Items.Cast(Of String))
+                    ' A scan that finds no port leaves no port chosen.
+                    App.Click(form.Comm)
+                    form.Download.PerformClick()
+                    Assert.Equal({"Please select COM Port!!"}, app.Shown)
                     Using display As New DisplayProcess
                         App.Click(form.Comm)
                         Assert.Equal({"", "Com3"}, form.Comm.Items.Cast(Of String))
