@@ -5,7 +5,7 @@ Module Module1
     ''' Waits DT milliseconds while pumping messages; a negative elapsed time restarts the wait.
     ''' </summary>
     Public Sub TimeDelay(ByRef DT As Int32)
-        Dim Start_Time As Int32
+        Dim Start_Time As Int64
         Start_Time = GetTickCount()
         Do
             System.Windows.Forms.Application.DoEvents()
