@@ -1,3 +1,5 @@
+' Form1: the ASCII and Hex options, Save of a .vfd file, Set All Default, the user-defined
+' character slots and the Com Port scan.
 Imports System.Windows.Forms
 
 Partial Friend Class Form1

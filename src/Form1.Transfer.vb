@@ -1,3 +1,5 @@
+' Form1: the setting lists, Download Setting To VFD, Get Setting From VFD, Load of a .vfd file, the
+' Clear buttons, the character grid's clicks and line 1's Hex option.
 Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
