@@ -4,7 +4,6 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Partial Friend Class Form1
 	Inherits System.Windows.Forms.Form
-#Region "Old"
 	''' <summary>
 	''' Windows Forms needs a single-threaded apartment for its COM-based parts such as the
 	''' clipboard and common dialogs.
@@ -14,7 +13,6 @@ Partial Friend Class Form1
 		' Runs the message loop until this form closes, and Main returns only after that.
 		System.Windows.Forms.Application.Run(Form1)
 	End Sub
-#End Region
 	''' <summary>
 	''' The bound 1 gives two elements, indexes 0 and 1.
 	''' </summary>
