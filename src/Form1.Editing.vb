@@ -383,6 +383,6 @@ Partial Friend Class Form1
     ''' Each click rescans all 255 ports and rebuilds the list, dropping the previous selection.
     ''' </summary>
     Private Sub Comm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Comm.Click
-        Dim Temp As Boolean = auto_search_comport()
+        auto_search_comport()
     End Sub
 End Class

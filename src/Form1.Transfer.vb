@@ -206,9 +206,8 @@ Partial Friend Class Form1
             SerialPort1.Read(tmp_data, 0, SerialPort1.BytesToRead)
         End If
         '********************************************************************************************************
-        I = LBound(tmp_data)
         ' Only the first received byte is compared.
-        cmp_data = tmp_data(I)
+        cmp_data = tmp_data(0)
 
         ' The display answers with one byte that must equal out_len. On a mismatch 55 is sent and
         ' the transfer stops; on a match AA is sent and the settings follow.
@@ -238,8 +237,7 @@ Partial Friend Class Form1
         If SerialPort1.BytesToRead > 0 Then
             tmp_data = New Byte(1024) {}
             SerialPort1.Read(tmp_data, 0, SerialPort1.BytesToRead)
-            I = LBound(tmp_data)
-            cmp_data = tmp_data(I)
+            cmp_data = tmp_data(0)
         End If
         SerialPort1.Close() '關閉連接埠 
         TimeDelay(1000)
@@ -322,8 +320,7 @@ Partial Friend Class Form1
         Baud.Items.Add("9600,n,8,1")
         Baud.Items.Add("19200,n,8,1")
         Baud.SelectedIndex = 0
-        Dim tmp As Boolean
-        tmp = auto_search_comport()
+        auto_search_comport()
         Comm.SelectedIndex = 0
         Passthru.Items.Add("None     (Default)")
         Passthru.Items.Add("with ESC/POS command")
@@ -406,30 +403,29 @@ Partial Friend Class Form1
             Exit Sub
         End If
         '********************************************************************************************************
-        T = LBound(rec_data)
         MsgBox("Upload O.K!")
-        If rec_data(T + 2) < 2 Then
-            BaudRate.SelectedIndex = rec_data(T + 2)
+        If rec_data(2) < 2 Then
+            BaudRate.SelectedIndex = rec_data(2)
         End If
-        If rec_data(T + 4) < 16 Then
-            Char_Renamed.SelectedIndex = rec_data(T + 4)
+        If rec_data(4) < 16 Then
+            Char_Renamed.SelectedIndex = rec_data(4)
         End If
-        If rec_data(T + 6) < 10 Then
-            Command_Renamed.SelectedIndex = rec_data(T + 6)
+        If rec_data(6) < 10 Then
+            Command_Renamed.SelectedIndex = rec_data(6)
         End If
-        If rec_data(T + 68) < 3 Then
-            Passthru.SelectedIndex = rec_data(T + 68)
+        If rec_data(68) < 3 Then
+            Passthru.SelectedIndex = rec_data(68)
         End If
-        If rec_data(T + 1) < 11 Then
-            standby.SelectedIndex = rec_data(T + 1)
+        If rec_data(1) < 11 Then
+            standby.SelectedIndex = rec_data(1)
         End If
 
         ' Only values 0 to 3 are stored. Any other value leaves welcom_scroll and both checkboxes
         ' unchanged.
-        If rec_data(T + 3) < 4 Then
-            welcom_scroll = rec_data(T + 3)
+        If rec_data(3) < 4 Then
+            welcom_scroll = rec_data(3)
         End If
-        Select Case rec_data(T + 3)
+        Select Case rec_data(3)
             Case 0
                 Scrollupline.CheckState = System.Windows.Forms.CheckState.Checked
                 Scrolllowline.CheckState = System.Windows.Forms.CheckState.Checked
@@ -500,7 +496,6 @@ ErrorHandler:
         MsgBox("Error")
     End Sub
     Private Sub Refresh_AP()
-        Dim tmp_Psc() As Integer
         ' The .vfd file holds the 126 setting bytes in rec_data order 1 to 126, the same block
         ' sent to the display. Element 0 is not read.
         FileOpen(1, read_data, OpenMode.Binary)
@@ -508,9 +503,7 @@ ErrorHandler:
         For I = 1 To 126
             FileGet(1, rec_data(I))
         Next
-        ReDim tmp_Psc(0)
-        tmp_Psc(0) = 1
-        FileClose(tmp_Psc)
+        FileClose(1)
 
         standby.SelectedIndex = rec_data(1)
         BaudRate.SelectedIndex = rec_data(2)
@@ -619,8 +612,7 @@ ErrorHandler:
     End Sub
 
     Private Sub Op_L1H_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Op_L1H.CheckedChanged
-        Dim Checked As Boolean = eventSender.Checked
-        If Checked Then
+        If eventSender.Checked Then
             Label_L1A1(0).Visible = False
             Label_L1A1(1).Visible = False
             Label_L1A1(2).Visible = False
