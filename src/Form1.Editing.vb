@@ -248,28 +248,28 @@ Partial Friend Class Form1
 	End Sub
 
 	Sub map_save()
-		rec_data(udc_addr) = CByte(x3)
+		rec_data(udc_addr) = x3
 		rec_data(udc_addr + 1) = 0
         For I = 0 To 6
             ' A button counts as lit only with the exact system color map_reset assigns; any other
             ' color reads as unlit.
-            If (map1(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 1) = rec_data(udc_addr + 1) + (CDec(2) ^ I)
+            If (map1(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 1) = rec_data(udc_addr + 1) + (2 ^ I)
         Next I
 		rec_data(udc_addr + 2) = 0
         For I = 0 To 6
-            If (map2(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 2) = rec_data(udc_addr + 2) + (CDec(2) ^ I)
+            If (map2(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 2) = rec_data(udc_addr + 2) + (2 ^ I)
         Next I
 		rec_data(udc_addr + 3) = 0
         For I = 0 To 6
-            If (map3(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 3) = rec_data(udc_addr + 3) + (CDec(2) ^ I)
+            If (map3(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 3) = rec_data(udc_addr + 3) + (2 ^ I)
         Next I
 		rec_data(udc_addr + 4) = 0
         For I = 0 To 6
-            If (map4(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 4) = rec_data(udc_addr + 4) + (CDec(2) ^ I)
+            If (map4(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 4) = rec_data(udc_addr + 4) + (2 ^ I)
         Next I
 		rec_data(udc_addr + 5) = 0
         For I = 0 To 6
-            If (map5(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 5) = rec_data(udc_addr + 5) + (CDec(2) ^ I)
+            If (map5(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)) Then rec_data(udc_addr + 5) = rec_data(udc_addr + 5) + (2 ^ I)
         Next I
 	End Sub
 
@@ -291,19 +291,19 @@ Partial Friend Class Form1
             Me.UDC_TEXT.Text = Hex(rec_data(udc_addr))
         End If
         For I = 0 To 6
-            If ((rec_data(udc_addr + 1) And (CDec(2) ^ I)) <> 0) Then
+            If ((rec_data(udc_addr + 1) And (2 ^ I)) <> 0) Then
                 map1(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
             End If
-            If ((rec_data(udc_addr + 2) And (CDec(2) ^ I)) <> 0) Then
+            If ((rec_data(udc_addr + 2) And (2 ^ I)) <> 0) Then
                 map2(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
             End If
-            If ((rec_data(udc_addr + 3) And (CDec(2) ^ I)) <> 0) Then
+            If ((rec_data(udc_addr + 3) And (2 ^ I)) <> 0) Then
                 map3(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
             End If
-            If ((rec_data(udc_addr + 4) And (CDec(2) ^ I)) <> 0) Then
+            If ((rec_data(udc_addr + 4) And (2 ^ I)) <> 0) Then
                 map4(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
             End If
-            If ((rec_data(udc_addr + 5) And (CDec(2) ^ I)) <> 0) Then
+            If ((rec_data(udc_addr + 5) And (2 ^ I)) <> 0) Then
                 map5(I).BackColor = System.Drawing.ColorTranslator.FromOle(&H80000008)
             End If
         Next I
