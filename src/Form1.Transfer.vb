@@ -483,12 +483,12 @@ Partial Friend Class Form1
             Exit Sub
         End If
 
-        ' Style 1 shows OK and Cancel. The file loads only on OK, which returns 1.
-        I = MsgBox("Are you sure to Load ?", 1, "Load File")
+        ' The file loads only on OK.
+        I = MsgBox("Are you sure to Load ?", MsgBoxStyle.OkCancel, "Load File")
         udc_addr = &H45
         udc_cont = 1
         On Error GoTo ErrorHandler
-        If I = 1 Then
+        If I = MsgBoxResult.Ok Then
             Refresh_AP()
         End If
         Exit Sub
