@@ -85,14 +85,14 @@ Partial Friend Class Form1
         OpenFileSave.Filter = "VFD Files(*.bin) | *.vfd"
         If OpenFileSave.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         OpenFileOpen.FileName = OpenFileSave.FileName
-        read_data = OpenFileOpen.FileName
+        file_name = OpenFileOpen.FileName
 
         If System.IO.Path.GetFileName(OpenFileOpen.FileName) = "VFD.vfd" Then
             MsgBox("VFD.vfd can't be saved")
             Exit Sub
         End If
 
-        If read_data = "" Then Exit Sub
+        If file_name = "" Then Exit Sub
         rec_data(1) = standby.SelectedIndex
         rec_data(2) = BaudRate.SelectedIndex
         rec_data(4) = Char_Renamed.SelectedIndex
@@ -153,7 +153,7 @@ Partial Friend Class Form1
 
         ' Binary mode writes bytes 1 to 126 in order, one byte per FilePut. File number 2 must not
         ' already be open.
-        FileOpen(2, read_data, OpenMode.Binary)
+        FileOpen(2, file_name, OpenMode.Binary)
         For Rcont = 1 To 126
             FilePut(2, rec_data(Rcont))
         Next Rcont

@@ -62,14 +62,14 @@ Partial Friend Class Form1
         End If
         rec_data(3) = welcom_scroll
         'Line1 data
-        Form1_tmp_data = ""
+        tmp_text = ""
         If Op_L1A.Checked = True Then
             Op_L1H.Checked = True
         End If
         For I = 1 To 20
-            Form1_tmp_data = Form1_tmp_data & L1H(I).Text
+            tmp_text = tmp_text & L1H(I).Text
         Next I
-        length = Len(Form1_tmp_data)
+        length = Len(tmp_text)
         start_addr = 1
         out_addr = 7
         ' Each output byte comes from two consecutive hex characters, e.g. "4A" gives 4 * 16 + 10
@@ -77,8 +77,8 @@ Partial Friend Class Form1
         ' and the other 17 are zero.
         For I = 1 To 20
             If (I * 2) <= length Then
-                wrk_1 = Mid(Form1_tmp_data, start_addr, 1)
-                wrk_2 = Mid(Form1_tmp_data, (start_addr + 1), 1)
+                wrk_1 = Mid(tmp_text, start_addr, 1)
+                wrk_2 = Mid(tmp_text, (start_addr + 1), 1)
                 rec_data(out_addr) = StrToDec(wrk_1) * 16 + StrToDec(wrk_2)
             Else
                 rec_data(out_addr) = 0
@@ -87,20 +87,20 @@ Partial Friend Class Form1
             out_addr = out_addr + 1
         Next I
         'Line2 data
-        Form1_tmp_data = ""
+        tmp_text = ""
         If Op_L2A.Checked = True Then
             Op_L2H.Checked = True
         End If
         For I = 1 To 40
-            Form1_tmp_data = Form1_tmp_data & L2H(I).Text
+            tmp_text = tmp_text & L2H(I).Text
         Next I
-        length = Len(Form1_tmp_data)
+        length = Len(tmp_text)
         start_addr = 1
         out_addr = 27
         For I = 1 To 40
             If (I * 2) <= length Then
-                wrk_1 = Mid(Form1_tmp_data, start_addr, 1)
-                wrk_2 = Mid(Form1_tmp_data, (start_addr + 1), 1)
+                wrk_1 = Mid(tmp_text, start_addr, 1)
+                wrk_2 = Mid(tmp_text, (start_addr + 1), 1)
                 rec_data(out_addr) = StrToDec(wrk_1) * 16 + StrToDec(wrk_2)
 
             Else
@@ -141,26 +141,26 @@ Partial Friend Class Form1
         command_part(0) = &H1B
         command_part(1) = &HEF
         'compute and send download date
-        Form1_tmp_data = Year(Now)
-        sc_n5c = VB.Left(Form1_tmp_data, 1)
-        sc_n5d = Mid(Form1_tmp_data, 2, 1)
-        sc_n4c = Mid(Form1_tmp_data, 3, 1)
-        sc_n4d = Mid(Form1_tmp_data, 4, 1)
-        Form1_tmp_data = Month(Now)
-        If Len(Form1_tmp_data) = 2 Then
-            sc_n3c = VB.Left(Form1_tmp_data, 1)
-            sc_n3d = Mid(Form1_tmp_data, 2, 1)
+        tmp_text = Year(Now)
+        sc_n5c = VB.Left(tmp_text, 1)
+        sc_n5d = Mid(tmp_text, 2, 1)
+        sc_n4c = Mid(tmp_text, 3, 1)
+        sc_n4d = Mid(tmp_text, 4, 1)
+        tmp_text = Month(Now)
+        If Len(tmp_text) = 2 Then
+            sc_n3c = VB.Left(tmp_text, 1)
+            sc_n3d = Mid(tmp_text, 2, 1)
         Else
             sc_n3c = 0
-            sc_n3d = VB.Left(Form1_tmp_data, 1)
+            sc_n3d = VB.Left(tmp_text, 1)
         End If
-        Form1_tmp_data = Day(Now)
-        If Len(Form1_tmp_data) = 2 Then
-            sc_n2c = VB.Left(Form1_tmp_data, 1)
-            sc_n2d = Mid(Form1_tmp_data, 2, 1)
+        tmp_text = Day(Now)
+        If Len(tmp_text) = 2 Then
+            sc_n2c = VB.Left(tmp_text, 1)
+            sc_n2d = Mid(tmp_text, 2, 1)
         Else
             sc_n2c = 0
-            sc_n2d = VB.Left(Form1_tmp_data, 1)
+            sc_n2d = VB.Left(tmp_text, 1)
         End If
 
         ' Expected reply byte: the first two year digits as a number, minus the sum of the last
@@ -376,9 +376,9 @@ Partial Friend Class Form1
         Loop
         If SerialPort1.BytesToRead > 0 Then
         Else
-            Form1_tmp_data = Comm.Text + " can't be open !!"
+            tmp_text = Comm.Text + " can't be open !!"
             SerialPort1.Close()
-            MsgBox(Form1_tmp_data)
+            MsgBox(tmp_text)
             Exit Sub
         End If
         '********************************************************************************************************
@@ -477,9 +477,9 @@ Partial Friend Class Form1
         OpenFileSave.Filter = "VFD Files(*.vfd) | *.vfd"
         If OpenFileOpen.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         OpenFileSave.FileName = OpenFileOpen.FileName
-        read_data = OpenFileOpen.FileName
+        file_name = OpenFileOpen.FileName
         ' An empty name loads nothing.
-        If read_data = "" Then
+        If file_name = "" Then
             Exit Sub
         End If
 
@@ -498,7 +498,7 @@ ErrorHandler:
     Private Sub Refresh_AP()
         ' The .vfd file holds the 126 setting bytes in rec_data order 1 to 126, the same block
         ' sent to the display. Element 0 is not read.
-        FileOpen(1, read_data, OpenMode.Binary)
+        FileOpen(1, file_name, OpenMode.Binary)
         '***********************************************************************   
         For I = 1 To 126
             FileGet(1, rec_data(I))

@@ -189,10 +189,10 @@ Partial Friend Class Form1
 	Dim setBuad As String
 	Dim length As Integer
 	''' <summary>
-	''' Like the other String fields, read_data starts as Nothing, not as an empty string, until it
-	''' is first assigned.
+	''' The .vfd file last chosen in the Save or Load dialog. Like the other String fields, it starts
+	''' as Nothing, not as an empty string, until it is first assigned.
 	''' </summary>
-	Dim read_data As String
+	Dim file_name As String
 	''' <summary>
 	''' In VB.NET the As clause applies to every name in the list, so str2, str1 and str3 are all
 	''' String. Each starts as Nothing. VB string functions such as Len, Mid and the &amp; operator
@@ -207,7 +207,7 @@ Partial Friend Class Form1
 	''' </summary>
 	Dim c_data As Byte
 	Dim setting As String
-	Dim Form1_tmp_data As String
+	Dim tmp_text As String
 	''' <summary>
 	''' Being a Byte, Rcont cannot count past 255. With the default integer overflow checks, adding
 	''' 1 to 255 throws OverflowException rather than wrapping to 0.
