@@ -14,10 +14,6 @@ Partial Friend Class Form1
 		System.Windows.Forms.Application.Run(Form1)
 	End Sub
 	''' <summary>
-	''' The bound 1 gives two elements, indexes 0 and 1.
-	''' </summary>
-	Dim conet(1) As Byte
-	''' <summary>
 	''' VB array bounds are upper indexes, so this holds 1025 bytes, indexes 0 to 1024.
 	''' </summary>
 	Dim rec_data(1024) As Byte

@@ -181,12 +181,6 @@ Partial Friend Class Form1
 	Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
 #End Region
 
-	Dim Port As Integer
-	''' <summary>
-	''' setBuad and setting are String fields and start as Nothing, so comparing them with = "" is
-	''' True before any assignment, but calling a member on them throws.
-	''' </summary>
-	Dim setBuad As String
 	Dim length As Integer
 	''' <summary>
 	''' The .vfd file last chosen in the Save or Load dialog. Like the other String fields, it starts
@@ -206,7 +200,6 @@ Partial Friend Class Form1
 	''' instead of wrapping, and a non-numeric string throws InvalidCastException.
 	''' </summary>
 	Dim c_data As Byte
-	Dim setting As String
 	Dim tmp_text As String
 	''' <summary>
 	''' Being a Byte, Rcont cannot count past 255. With the default integer overflow checks, adding
@@ -218,7 +211,6 @@ Partial Friend Class Form1
 	''' same 0 to 255 run-time range check.
 	''' </summary>
 	Dim udc_addr, udc_cont As Byte
-	Dim k As Short
 	Dim I As Short
 	Dim j As Short
 	Dim q As Short
